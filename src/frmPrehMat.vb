@@ -11,9 +11,14 @@ Public Class frmPrehMat
     ''' and the relation-bound pallet grid already have rows to show.
     ''' </summary>
     Private Sub frmPrehMat_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ' Under Mono the pallet grid is bound once the materials are in: before that the relation, which Mono
+        ' also drops while the designer sets the form up, gives it no pallet columns.
+        Me.dgvPalety.DataSource = Nothing
         Me.TblMerneJednotkyTableAdapter.Fill(Me.DsData.tblMerneJednotky)
         Me.TblPaletyTableAdapter.Fill(Me.DsData.tblPalety)
         Me.TblMaterialTableAdapter.Fill(Me.DsData.tblMaterial)
+        Me.TblPaletyBindingSource.DataMember = "FK_tblPalety_To_tblMaterial"
+        Me.dgvPalety.DataSource = Me.TblPaletyBindingSource
     End Sub
 
     Private Sub btnZavrit_Click(sender As Object, e As EventArgs) Handles btnZavrit.Click
@@ -29,6 +34,8 @@ Public Class frmPrehMat
     End Sub
 
     Public Sub RefreshRazeni()
+        ' While the designer sets the form up, the binding source has no list to sort yet (Mono throws then).
+        If Not Me.TblMaterialBindingSource.SupportsSorting Then Exit Sub
         If Me.rbRaditCisloMat.Checked Then
             Me.TblMaterialBindingSource.Sort = "ID_Materialu ASC"
         Else
@@ -77,6 +84,8 @@ Public Class frmPrehMat
     End Sub
 
     Private Sub TblMaterialBindingSource_PositionChanged(sender As Object, e As EventArgs) Handles TblMaterialBindingSource.PositionChanged
+        ' Mono raises PositionChanged while there is no current material too.
+        If Me.TblMaterialBindingSource.Position < 0 Then Exit Sub
         Dim kodMat As Integer = Me.TblMaterialBindingSource.Current("ID_Materialu")
         ' HAVING keeps only the current material's group, so at most one row returns; pallets
         ' holding 40 and 25 give 65. With no pallets there is no row, and the box shows 0.
@@ -114,6 +123,7 @@ Public Class frmPrehMat
     End Sub
 
     Private Sub btnUlozit_Click(sender As Object, e As EventArgs) Handles btnUlozit.Click
+        UlozDoDb("Nepodařilo se uložit změny do databáze")
         RezimEditace(False)
     End Sub
 End Class
