@@ -5,8 +5,8 @@ Public Class frmMaterial
     End Sub
 
     Private Sub frmMaterial_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        ' Units load first so the combo column can resolve ID_Merna_Jed when materials appear.
         PripravMrizku(Me.dgvMaterial)
+        ' Units load first so the combo column can resolve ID_Merna_Jed when materials appear.
         Me.TblMerneJednotkyTableAdapter.Fill(Me.DsData.tblMerneJednotky)
         Me.TblMaterialTableAdapter.Fill(Me.DsData.tblMaterial)
 

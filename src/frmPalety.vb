@@ -5,8 +5,8 @@ Public Class frmPalety
     End Sub
 
     Private Sub frmPalety_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        ' Lookup tables load first so the combo columns can resolve their IDs when pallets appear.
         PripravMrizku(Me.dgvPalety)
+        ' Lookup tables load first so the combo columns can resolve their IDs when pallets appear.
         Me.TblTypyPaletTableAdapter.Fill(Me.DsData.tblTypyPalet)
         Me.TblStavyPaletTableAdapter.Fill(Me.DsData.tblStavyPalet)
         Me.TblMaterialTableAdapter.Fill(Me.DsData.tblMaterial)
