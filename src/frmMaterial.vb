@@ -14,6 +14,7 @@ Public Class frmMaterial
     Public Sub Ulozit()
         ' Commits the open cell and row into DsData; otherwise the last edit is not saved.
         Me.Validate()
+        Me.dgvMaterial.EndEdit() ' Mono's Validate leaves the grid's open cell as it is.
         Me.TblMaterialBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.DsData)
     End Sub

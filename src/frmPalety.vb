@@ -16,6 +16,7 @@ Public Class frmPalety
     Public Sub Ulozit()
         ' Commits the open cell and row into DsData; otherwise the last edit is not saved.
         Me.Validate()
+        Me.dgvPalety.EndEdit() ' Mono's Validate leaves the grid's open cell as it is.
         Me.TblPaletyBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.DsData)
     End Sub

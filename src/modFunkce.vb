@@ -15,15 +15,15 @@ Module modFunkce
 
     ''' <summary>
     ''' Readies a grid for Mono's DataGridView. Its own empty last row breaks when rows arrive or are added,
-    ''' so the navigator adds them; a new row, once committed, is listed twice until the rows are reset; and
-    ''' its combo cells neither show the DisplayMember nor store the ValueMember of their list, which the two
-    ''' handlers below do.
+    ''' so the navigator adds them; a new row, once committed, is listed twice, so the grid's surplus last row
+    ''' is removed (resetting all rows breaks the grid while it is moving to another row); and its combo cells
+    ''' neither show the DisplayMember nor store the ValueMember of their list, which the two handlers below do.
     ''' </summary>
     Public Sub PripravMrizku(dgv As DataGridView)
         dgv.AllowUserToAddRows = False
         Dim zdroj As BindingSource = dgv.DataSource
         AddHandler zdroj.ListChanged,
-            Sub(sender, e) If dgv.Rows.Count > zdroj.Count Then zdroj.ResetBindings(False)
+            Sub(sender, e) If dgv.Rows.Count > zdroj.Count Then dgv.Rows.RemoveAt(dgv.Rows.Count - 1)
         AddHandler dgv.CellFormatting, AddressOf ZobrazPopisVyberu
         AddHandler dgv.DataError, AddressOf UlozVyber
     End Sub

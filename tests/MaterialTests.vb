@@ -65,6 +65,30 @@ Public Class MaterialTests
         Assert.Equal(2L, Sql("SELECT COUNT(*) FROM tblMaterial"))
     End Sub
 
+    ''' <summary>Types the text into the cell as a user does, leaving the cell's edit open.</summary>
+    Private Shared Sub Napis(bunka As DataGridViewCell, text As String)
+        bunka.DataGridView.CurrentCell = bunka
+        bunka.DataGridView.BeginEdit(True)
+        bunka.DataGridView.EditingControl.Text = text
+    End Sub
+
+    <Fact>
+    Public Sub Novy_radek_lze_opustit_a_Ulozit_zapise_i_otevrenou_bunku()
+        Material(1, "Drát")
+        Dim f = Otevri(Of frmMaterial)(Menu.btnMaterial)
+        Dim g = f.dgvMaterial
+        f.BindingNavigatorAddNewItem.PerformClick()
+        Napis(g.Rows(1).Cells(1), "Šroub")
+        g.Rows(1).Cells(2).Value = 1
+        Napis(g.Rows(1).Cells(3), "10")
+        g.CurrentCell = g.Rows(0).Cells(1)
+        Assert.Equal({"Drát", "Šroub"}, g.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(1).Value))
+        Napis(g.Rows(0).Cells(6), "nerez")
+        f.TblMaterialBindingNavigatorSaveItem.PerformClick()
+        Assert.Equal("nerez", Sql("SELECT Koment FROM tblMaterial WHERE ID_Materialu = 1"))
+        Assert.Equal(10, Sql("SELECT Mnoz_Poj FROM tblMaterial WHERE ID_Materialu = 2"))
+    End Sub
+
     <Fact>
     Public Sub Zavrit_se_pta_jen_po_zmene_a_Ano_ulozi()
         Material(1, "Šroub")

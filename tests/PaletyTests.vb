@@ -24,4 +24,17 @@ Public Class PaletyTests
         Assert.Equal({4, 5}, p.dgvPalety.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(0).Value))
         Assert.Equal("65", p.tbCelkoveMnozstvi.Text)
     End Sub
+
+    <Fact>
+    Public Sub Ulozit_zapise_material_vybrany_v_otevrene_bunce()
+        Material(1, "Šroub")
+        Material(2, "Drát")
+        Paleta(4, 1, 40)
+        Dim f = Otevri(Of frmPalety)(Menu.btnPalety)
+        f.dgvPalety.CurrentCell = f.dgvPalety.Rows(0).Cells(4)
+        f.dgvPalety.BeginEdit(True)
+        CType(f.dgvPalety.EditingControl, ComboBox).SelectedIndex = 1
+        f.TblPaletyBindingNavigatorSaveItem.PerformClick()
+        Assert.Equal(2, Sql("SELECT ID_Materialu FROM tblPalety WHERE ID_Palety = 4"))
+    End Sub
 End Class
