@@ -19,6 +19,11 @@ Public Class frmPrehMat
         Me.TblMaterialTableAdapter.Fill(Me.DsData.tblMaterial)
         Me.TblPaletyBindingSource.DataMember = "FK_tblPalety_To_tblMaterial"
         Me.dgvPalety.DataSource = Me.TblPaletyBindingSource
+        ' Under Mono an empty box does not go back to its number column as DBNull, as it does on Windows, and
+        ' the form then refuses to close.
+        For Each pole In {Me.tbMnozPoj, Me.tbMaxDoPal}
+            AddHandler pole.DataBindings("Text").Parse, Sub(vazba, prevod) If prevod.Value = "" Then prevod.Value = DBNull.Value
+        Next
     End Sub
 
     Private Sub btnZavrit_Click(sender As Object, e As EventArgs) Handles btnZavrit.Click
@@ -83,8 +88,9 @@ Public Class frmPrehMat
         End Try
     End Sub
 
-    Private Sub TblMaterialBindingSource_PositionChanged(sender As Object, e As EventArgs) Handles TblMaterialBindingSource.PositionChanged
-        ' Mono raises PositionChanged while there is no current material too.
+    Private Sub TblMaterialBindingSource_PositionChanged(sender As Object, e As EventArgs) Handles TblMaterialBindingSource.CurrentChanged
+        ' Handles CurrentChanged: when the last material is removed, Mono moves the position raising only that.
+        ' Mono raises it while there is no current material too.
         If Me.TblMaterialBindingSource.Position < 0 Then Exit Sub
         Dim kodMat As Integer = Me.TblMaterialBindingSource.Current("ID_Materialu")
         ' HAVING keeps only the current material's group, so at most one row returns; pallets

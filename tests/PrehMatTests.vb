@@ -45,6 +45,16 @@ Public Class PrehMatTests
         f.btnPosledni.PerformClick()
         Assert.Null(Odpovez("OK", AddressOf f.btnOdstranit.PerformClick))
         Assert.Equal("Šroub", Sql("SELECT Nazev_Mat FROM tblMaterial"))
+        Assert.Equal("65", f.tbCelkoveMnozstvi.Text)
+    End Sub
+
+    <Fact>
+    Public Sub Zavrit_zavre_i_material_bez_mnozstvi()
+        Sql("INSERT INTO tblMaterial (ID_Materialu, Nazev_Mat, ID_Merna_Jed) VALUES (3, 'Plech', 1)")
+        Dim f = Otevri(Of frmPrehMat)(Menu.btnPrehMaterial)
+        f.btnPosledni.PerformClick()
+        f.btnZavrit.PerformClick()
+        Assert.True(f.IsDisposed)
     End Sub
 
     <Fact>
