@@ -1,11 +1,14 @@
 Public Class PaletyTests
     Inherits TestFormularu
 
-    <Fact>
-    Public Sub Ulozena_paleta_je_v_prehledu_pod_svym_materialem()
+    Public Sub New()
         Material(1, "Šroub")
         Material(2, "Drát")
         Paleta(4, 1, 40)
+    End Sub
+
+    <Fact>
+    Public Sub Ulozena_paleta_je_v_prehledu_pod_svym_materialem()
         Dim f = Otevri(Of frmPalety)(Menu.btnPalety)
         f.BindingNavigatorAddNewItem.PerformClick()
         Dim nova = f.dgvPalety.Rows(1)
@@ -27,9 +30,6 @@ Public Class PaletyTests
 
     <Fact>
     Public Sub Ulozit_zapise_material_vybrany_v_otevrene_bunce()
-        Material(1, "Šroub")
-        Material(2, "Drát")
-        Paleta(4, 1, 40)
         Dim f = Otevri(Of frmPalety)(Menu.btnPalety)
         f.dgvPalety.CurrentCell = f.dgvPalety.Rows(0).Cells(4)
         f.dgvPalety.BeginEdit(True)
