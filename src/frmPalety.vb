@@ -22,6 +22,9 @@ Public Class frmPalety
     End Sub
 
     Private Sub btnZavri_Click(sender As Object, e As EventArgs) Handles btnZavri.Click
+        ' The open cell and row are committed first, so that their edit counts as a change too.
+        Me.dgvPalety.EndEdit()
+        Me.TblPaletyBindingSource.EndEdit()
         ' GetChanges is Nothing when nothing changed, so the prompt appears only after edits.
         If Not IsNothing(DsData.GetChanges) Then
             If MsgBox("Chcete uložit změny", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "DATA BYLA ZMĚNĚNA") = MsgBoxResult.Yes Then Ulozit()

@@ -101,5 +101,10 @@ Public Class MaterialTests
         f.BindingNavigatorDeleteItem.PerformClick()
         Assert.Equal("DATA BYLA ZMĚNĚNA", Odpovez("Yes", AddressOf f.btnZavri.PerformClick))
         Assert.Equal("Drát", Sql("SELECT Nazev_Mat FROM tblMaterial"))
+
+        f = Otevri(Of frmMaterial)(Menu.btnMaterial)
+        Napis(f.dgvMaterial.Rows(0).Cells(6), "nerez")
+        Assert.Equal("DATA BYLA ZMĚNĚNA", Odpovez("Yes", AddressOf f.btnZavri.PerformClick))
+        Assert.Equal("nerez", Sql("SELECT Koment FROM tblMaterial"))
     End Sub
 End Class
