@@ -64,6 +64,7 @@ Public Class frmPrehMat
     End Sub
 
     Private Sub btnOdstranit_Click(sender As Object, e As EventArgs) Handles btnOdstranit.Click
+        If Me.TblMaterialBindingSource.Position < 0 Then Exit Sub ' no material, so nothing to delete
         Dim kodMat As Integer = Me.TblMaterialBindingSource.Current("ID_Materialu")
         Dim sql As String = "SELECT * FROM tblPalety WHERE ID_Materialu=" & kodMat
         Dim dv As DataView = SpustSQL(sql)

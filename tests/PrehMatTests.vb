@@ -46,6 +46,10 @@ Public Class PrehMatTests
         Assert.Null(Odpovez("OK", AddressOf f.btnOdstranit.PerformClick))
         Assert.Equal("Šroub", Sql("SELECT Nazev_Mat FROM tblMaterial"))
         Assert.Equal("65", f.tbCelkoveMnozstvi.Text)
+        Sql("DELETE FROM tblPalety")
+        Assert.Null(Odpovez("OK", AddressOf f.btnOdstranit.PerformClick))
+        Assert.Equal(0L, Sql("SELECT COUNT(*) FROM tblMaterial"))
+        Assert.Null(Odpovez("OK", AddressOf f.btnOdstranit.PerformClick))
     End Sub
 
     <Fact>
