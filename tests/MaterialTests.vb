@@ -65,13 +65,6 @@ Public Class MaterialTests
         Assert.Equal(2L, Sql("SELECT COUNT(*) FROM tblMaterial"))
     End Sub
 
-    ''' <summary>Types the text into the cell as a user does, leaving the cell's edit open.</summary>
-    Private Shared Sub Napis(bunka As DataGridViewCell, text As String)
-        bunka.DataGridView.CurrentCell = bunka
-        bunka.DataGridView.BeginEdit(True)
-        bunka.DataGridView.EditingControl.Text = text
-    End Sub
-
     <Fact>
     Public Sub Novy_radek_lze_opustit_a_Ulozit_zapise_i_otevrenou_bunku()
         Material(1, "Drát")

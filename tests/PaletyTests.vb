@@ -37,9 +37,7 @@ Public Class PaletyTests
         f.TblPaletyBindingNavigatorSaveItem.PerformClick()
         Assert.Equal(2, Sql("SELECT ID_Materialu FROM tblPalety WHERE ID_Palety = 4"))
 
-        f.dgvPalety.CurrentCell = f.dgvPalety.Rows(0).Cells(3)
-        f.dgvPalety.BeginEdit(True)
-        f.dgvPalety.EditingControl.Text = "C3"
+        Napis(f.dgvPalety.Rows(0).Cells(3), "C3")
         Assert.Equal("DATA BYLA ZMĚNĚNA", Odpovez("Yes", AddressOf f.btnZavri.PerformClick))
         Assert.Equal("C3", Sql("SELECT Adr_Ulo FROM tblPalety"))
     End Sub

@@ -34,6 +34,13 @@ Public MustInherit Class TestFormularu
         Sql("INSERT INTO tblPalety VALUES (@p0, 1, 1, 'A1', @p1, @p2, NULL)", id, material, mnozstvi)
     End Sub
 
+    ''' <summary>Types the text into the cell as a user does, leaving the cell's edit open.</summary>
+    Protected Shared Sub Napis(bunka As DataGridViewCell, text As String)
+        bunka.DataGridView.CurrentCell = bunka
+        bunka.DataGridView.BeginEdit(True)
+        bunka.DataGridView.EditingControl.Text = text
+    End Sub
+
     Protected Function Otevri(Of T As Form)(tlacitko As Button) As T
         tlacitko.PerformClick()
         Return Application.OpenForms.OfType(Of T).Single()
