@@ -89,8 +89,8 @@ Public Class frmPrehMat
         End Try
     End Sub
 
-    Private Sub TblMaterialBindingSource_PositionChanged(sender As Object, e As EventArgs) Handles TblMaterialBindingSource.CurrentChanged
-        ' Handles CurrentChanged: when the last material is removed, Mono moves the position raising only that.
+    Private Sub TblMaterialBindingSource_CurrentChanged(sender As Object, e As EventArgs) Handles TblMaterialBindingSource.CurrentChanged
+        ' CurrentChanged, not PositionChanged: when the last material is removed, Mono moves the position raising only that.
         ' Mono raises it while there is no current material too.
         If Me.TblMaterialBindingSource.Position < 0 Then Exit Sub
         Dim kodMat As Integer = Me.TblMaterialBindingSource.Current("ID_Materialu")
