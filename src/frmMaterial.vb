@@ -40,8 +40,7 @@ Public Class frmMaterial
 
     Private Sub dgvMaterial_CellValidating(sender As Object, e As DataGridViewCellValidatingEventArgs) Handles dgvMaterial.CellValidating
         dgvMaterial.Rows(e.RowIndex).ErrorText = ""
-        Dim s As String = dgvMaterial.Columns(e.ColumnIndex).DataPropertyName
-        Select Case s
+        Select Case dgvMaterial.Columns(e.ColumnIndex).DataPropertyName
             Case "ID_Materialu", "Mnoz_Poj", "Mnoz_Do_Pal"
                 e.Cancel = Not JeCeleCislo(e, dgvMaterial)
             Case "Nazev_Mat", "ID_Merna_Jed"
